@@ -8,11 +8,11 @@ Public Module Modulo1
     As Long
     'Mouse_event
     Public Declare Sub mouse_event Lib "user32" _
-        (ByVal dwFlags As Long, _
-        ByVal dx As Long, _
-        ByVal dy As Long, _
-        ByVal cButtons As Long, _
-        ByVal dwExtraInfo As Long)
+        (ByVal dwFlags As Integer, _
+        ByVal dx As Integer, _
+        ByVal dy As Integer, _
+        ByVal cButtons As Integer, _
+        ByVal dwExtraInfo As IntPtr)
 
 
     ' CONSTANTES MOUSEEVENT
