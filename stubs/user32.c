@@ -13,6 +13,6 @@ void mouse_event(int dwFlags, int dx, int dy, int cButtons, intptr_t dwExtraInfo
     Display *display;
     if (!(dwFlags & MOUSEEVENTF_MOVE) || !(display = XOpenDisplay(NULL)))
         return;
-    XTestFakeRelativeMotionEvent(display, (int)dx, (int)dy, CurrentTime);
+    XTestFakeRelativeMotionEvent(display, dx, dy, CurrentTime);
     XCloseDisplay(display);
 }
