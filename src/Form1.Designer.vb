@@ -27,7 +27,7 @@ Partial Class Form1
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.NotifyIcon1 = New System.Windows.Forms.NotifyIcon(Me.components)
         Me.menu = New System.Windows.Forms.ContextMenuStrip(Me.components)
-        Me.XxxxxToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.SalirToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.menu.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -46,20 +46,20 @@ Partial Class Form1
         '
         'menu
         '
-        Me.menu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.XxxxxToolStripMenuItem})
+        Me.menu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SalirToolStripMenuItem})
         Me.menu.Name = "menu"
         Me.menu.Size = New System.Drawing.Size(111, 26)
         '
-        'XxxxxToolStripMenuItem
+        'SalirToolStripMenuItem
         '
-        Me.XxxxxToolStripMenuItem.BackColor = System.Drawing.Color.Tomato
-        Me.XxxxxToolStripMenuItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.XxxxxToolStripMenuItem.Font = New System.Drawing.Font("Tahoma", 10.0!)
-        Me.XxxxxToolStripMenuItem.Name = "XxxxxToolStripMenuItem"
-        Me.XxxxxToolStripMenuItem.Size = New System.Drawing.Size(110, 22)
-        Me.XxxxxToolStripMenuItem.Text = "Salir"
-        Me.XxxxxToolStripMenuItem.TextDirection = System.Windows.Forms.ToolStripTextDirection.Horizontal
-        Me.XxxxxToolStripMenuItem.ToolTipText = "Salir"
+        Me.SalirToolStripMenuItem.BackColor = System.Drawing.Color.Tomato
+        Me.SalirToolStripMenuItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.SalirToolStripMenuItem.Font = New System.Drawing.Font("Tahoma", 10.0!)
+        Me.SalirToolStripMenuItem.Name = "SalirToolStripMenuItem"
+        Me.SalirToolStripMenuItem.Size = New System.Drawing.Size(110, 22)
+        Me.SalirToolStripMenuItem.Text = "Salir"
+        Me.SalirToolStripMenuItem.TextDirection = System.Windows.Forms.ToolStripTextDirection.Horizontal
+        Me.SalirToolStripMenuItem.ToolTipText = "Salir"
         '
         'Form1
         '
@@ -81,6 +81,6 @@ Partial Class Form1
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
     Friend WithEvents NotifyIcon1 As System.Windows.Forms.NotifyIcon
     Friend WithEvents menu As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents XxxxxToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SalirToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
 End Class

@@ -40,7 +40,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub XxxxxToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles XxxxxToolStripMenuItem.Click
+    Private Sub SalirToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SalirToolStripMenuItem.Click
         ' End stops the process without normal form cleanup, so the icon is hidden and disposed
         ' first to keep it from lingering in the tray.
         NotifyIcon1.Visible = False
