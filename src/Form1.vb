@@ -6,7 +6,7 @@ Public Class Form1
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Moves the window off screen so only the tray icon shows. StartPosition is Manual, so
         ' this location is used.
-        Me.Location = New Size(-500, -500)
+        Me.Location = New Point(-500, -500)
         NotifyIcon1.Visible = True
         NotifyIcon1.BalloonTipTitle = "INFO"
         NotifyIcon1.BalloonTipText = "Evitar cierre de sesión 1.0" & vbNewLine & "by RALVETO [2011]"
